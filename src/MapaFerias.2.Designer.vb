@@ -1,0 +1,4 @@
+Partial Class MapaFerias
+
+    Inherits Telerik.Reporting.Report
+End Class
