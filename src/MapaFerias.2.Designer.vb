@@ -1,4 +1,0 @@
-Partial Class MapaFerias
-
-    Inherits Telerik.Reporting.Report
-End Class
