@@ -8,4 +8,11 @@ Public Module Rendering
         Return System.Text.Encoding.UTF8.GetString(result.DocumentBytes)
     End Function
 
+    ''' <summary>Renders the report and checks that no item printed an error text.</summary>
+    Public Function RenderWithoutErrors(report As Report) As String
+        Dim text = Render(report)
+        Assert.DoesNotContain("#ERROR", text)
+        Return text
+    End Function
+
 End Module
