@@ -934,7 +934,7 @@ Partial Class MapaOrdenadosSalariosDuo
         Me.TextBox35.Style.TextAlign = Telerik.Reporting.Drawing.HorizontalAlign.Center
         Me.TextBox35.Style.VerticalAlign = Telerik.Reporting.Drawing.VerticalAlign.Middle
         Me.TextBox35.StyleName = ""
-        Me.TextBox35.Value = "=Format(""{0:0.00}"",AbonosTotalIliquido)"
+        Me.TextBox35.Value = "=Format(""{0:0.00}"",Fields.AbonosTotalIliquido)"
         '
         'TextBox54
         '
@@ -1217,7 +1217,7 @@ Partial Class MapaOrdenadosSalariosDuo
         Me.TextBox43.Style.TextAlign = Telerik.Reporting.Drawing.HorizontalAlign.Center
         Me.TextBox43.Style.VerticalAlign = Telerik.Reporting.Drawing.VerticalAlign.Middle
         Me.TextBox43.StyleName = ""
-        Me.TextBox43.Value = "=Format(""{0:0.00}"",TotalAbonosTotalIliquido)"
+        Me.TextBox43.Value = "=Format(""{0:0.00}"",Fields.TotalAbonosTotalIliquido)"
         '
         'TextBox44
         '

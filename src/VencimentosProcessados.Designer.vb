@@ -91,7 +91,7 @@ Partial Class VencimentosProcessados
         Me.TextBox7.Style.Font.Size = Telerik.Reporting.Drawing.Unit.Point(8.0R)
         Me.TextBox7.Style.TextAlign = Telerik.Reporting.Drawing.HorizontalAlign.Center
         Me.TextBox7.Style.VerticalAlign = Telerik.Reporting.Drawing.VerticalAlign.Middle
-        Me.TextBox7.Value = "= Format(""{0:0.00}"", ValorFinalMesAnterior)"
+        Me.TextBox7.Value = "= Format(""{0:0.00}"", Fields.ValorFinalMesAnterior)"
         '
         'TextBox8
         '
@@ -102,7 +102,7 @@ Partial Class VencimentosProcessados
         Me.TextBox8.Style.Font.Size = Telerik.Reporting.Drawing.Unit.Point(8.0R)
         Me.TextBox8.Style.TextAlign = Telerik.Reporting.Drawing.HorizontalAlign.Center
         Me.TextBox8.Style.VerticalAlign = Telerik.Reporting.Drawing.VerticalAlign.Middle
-        Me.TextBox8.Value = "= Format(""{0:0.00}"", ValorFinalMesActual)"
+        Me.TextBox8.Value = "= Format(""{0:0.00}"", Fields.ValorFinalMesActual)"
         '
         'TextBox9
         '
