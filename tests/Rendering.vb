@@ -1,5 +1,8 @@
 Imports Telerik.Reporting
 
+' MapaFerias keeps its month totals in a Shared field, so its tests must not run side by side.
+<Assembly: CollectionBehavior(DisableTestParallelization:=True)>
+
 ''' <summary>Renders a report as this library's callers do, to the stand-in's plain text.</summary>
 Public Module Rendering
 

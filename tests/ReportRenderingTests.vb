@@ -132,4 +132,35 @@ Public Class ReportRenderingTests
         Assert.Contains("PT50000", text)
     End Sub
 
+    <Fact>
+    Public Sub MapaFerias_PaintsTheMarkedDaysAndCountsEachMonth()
+        Dim row = Function(mes As String, nome As String, dias As Dictionary(Of String, Integer)) New MapaFerias.Dados With {.Mes = mes, .Nome = nome, .DiasMeses = dias, .Total = dias.Count}
+        Dim text = RenderWithoutErrors(New MapaFerias(New List(Of MapaFerias.Dados) From {
+            row("Julho", "Ana", New Dictionary(Of String, Integer) From {{"A3", 1}, {"A4", 1}}),
+            row("Agosto", "Rui", New Dictionary(Of String, Integer)),
+            row("Julho", "Eva", New Dictionary(Of String, Integer))}, "Escola Sede", New Bitmap(2, 2)))
+
+        Dim printed = Lines(text).ToList()
+        Dim ana = printed.Single(Function(l) l.Contains("| Ana |"))
+        Assert.Equal(2, ana.Split({"[Navy]"}, StringSplitOptions.None).Length - 1)
+        Assert.DoesNotContain("[Navy]", printed.Single(Function(l) l.Contains("| Eva |")))
+        Assert.True(printed.FindIndex(Function(l) l.Contains("| Eva |")) < printed.FindIndex(Function(l) l.Contains("| Rui |")))
+        Assert.Equal({" | TOTAL DE FUNCIONÁRIOS NO MÊS | 2", " | TOTAL DE FUNCIONÁRIOS NO MÊS | 1"}, printed.Where(Function(l) l.Contains("NO MÊS")))
+    End Sub
+
+    <Fact>
+    Public Sub RegistoBiografico_BlanksZeroCountsInItsTables()
+        Dim data As New RegistoBiografico.Dados With {.ImgCabecalho = New Bitmap(2, 2), .Nome = "Ana Silva", .NumProc = 31}
+        data.TabFalt.Add(New RegistoBiografico.Dados.TabFaltas With {.Falt1F = "A", .Falt1 = "0", .Falt2F = "B", .Falt2 = "3", .Falt3 = "0/0", .Falt4 = "00", .Falt5 = "1", .Falt6 = "2"})
+        data.TabLic.Add(New RegistoBiografico.Dados.TabLicencas With {.Lic1 = 0, .Lic2 = 4})
+        data.TabServico.Add(New RegistoBiografico.Dados.TabTempoServ With {.Antig = 365})
+
+        Dim text = RenderWithoutErrors(New RegistoBiografico(data))
+
+        Assert.Contains("Ana Silva", text)
+        Assert.Contains("A |  | B | 3 |  |  |  | 00 |  | 1 |  | 2", Lines(text))
+        Assert.Contains(" | 4 |  |  |  |  | ", Lines(text))
+        Assert.Contains("365 |  |  |  | ", Lines(text))
+    End Sub
+
 End Class

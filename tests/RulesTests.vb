@@ -46,4 +46,15 @@ Public Class RulesTests
         Assert.Equal({"Ano Civil 2023", "1/2 Dias", "Horas", "(Não Docente)"}, {naoDocente.Periodo, naoDocente.Titulo1, naoDocente.Titulo2, naoDocente.Doc})
     End Sub
 
+    <Fact>
+    Public Sub MapaFerias_CountsTheRowsOfEachMonth()
+        Dim row = Function(mes As String) New MapaFerias.Dados With {.Mes = mes, .DiasMeses = New Dictionary(Of String, Integer)}
+        Dim report As New MapaFerias(New List(Of MapaFerias.Dados) From {row("Julho"), row("Agosto"), row("Julho")}, "Escola", New Drawing.Bitmap(1, 1))
+
+        Assert.Equal(2, MapaFerias.GetTotalFuncionariosMes("Julho"))
+        Assert.Equal(0, MapaFerias.GetTotalFuncionariosMes(" "))
+        Assert.Equal(0, MapaFerias.GetTotalFuncionariosMes(Nothing))
+        Assert.Equal(0, MapaFerias.GetTotalFuncionariosMes("Setembro"))
+    End Sub
+
 End Class

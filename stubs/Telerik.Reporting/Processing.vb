@@ -200,7 +200,7 @@ Namespace Telerik.Reporting.Processing
         Private Shared Function CallFunction(reportType As Type, name As String, args As Object()) As Object
             Dim candidates = reportType.GetMethods(BindingFlags.Public Or BindingFlags.Static Or BindingFlags.FlattenHierarchy).
                 Where(Function(m) String.Equals(m.Name, name, StringComparison.OrdinalIgnoreCase) AndAlso m.GetParameters().Length = args.Length).
-                OrderByDescending(Function(m) m.GetParameters().Where(Function(p, i) args(i) IsNot Nothing AndAlso p.ParameterType Is args(i).GetType()).Count()).
+                OrderByDescending(Function(m) m.GetParameters().Where(Function(p, i) If(args(i) Is Nothing, Not p.ParameterType.IsValueType, p.ParameterType Is args(i).GetType())).Count()).
                 ToList()
             If candidates.Count = 0 Then Throw New ExpressionException("The function '" & name & "' is not defined.")
             Dim method = candidates(0)
