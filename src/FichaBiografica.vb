@@ -5,6 +5,24 @@ Imports MilaLia.Core
 Partial Public Class FichaBiografica
     Inherits Telerik.Reporting.Report
 
+    ''' <summary>
+    ''' Data must not be Nothing, because Data.ImgCabecalho is read before anything else and would
+    ''' throw a NullReferenceException.
+    ''' </summary>
+    Sub New(ByVal Data As FichaBiografica.Dados)
+
+        InitializeComponent()
+
+        ' Runs after InitializeComponent so that the report's items already exist when the header
+        ' image is applied to them.
+        Utils.ConfigureHeaderImage(Me, Data.ImgCabecalho)
+
+        ' A single object is given as the data source, so the report renders this one record, and
+        ' its fields resolve by these property names; the tables read ListaHabilitacoes and
+        ' ListaEstagios from it.
+        Me.DataSource = Data
+    End Sub
+
     Partial Public Class Dados
         ''' <summary>
         ''' Data object behind the biographical report. Every member is a plain auto-property with
