@@ -5,7 +5,6 @@ Namespace Telerik.Reporting.Drawing
     Public Enum UnitType
         Pixel
         Point
-        Inch
         Mm
         Cm
     End Enum
@@ -39,7 +38,6 @@ Namespace Telerik.Reporting.Drawing
         Public Function ToCm() As Double
             Select Case Type
                 Case UnitType.Mm : Return Value / 10
-                Case UnitType.Inch : Return Value * 2.54
                 Case UnitType.Point : Return Value * 2.54 / 72
                 Case UnitType.Pixel : Return Value * 2.54 / 96
                 Case Else : Return Value
@@ -84,7 +82,6 @@ Namespace Telerik.Reporting.Drawing
     Public Enum VerticalAlign
         Top
         Middle
-        Bottom
     End Enum
 
     Public Enum HorizontalAlign
@@ -98,15 +95,10 @@ Namespace Telerik.Reporting.Drawing
         None
         Solid
         Dashed
-        Dotted
         [Double]
     End Enum
 
     Public Enum ImageSizeMode
-        AutoSize
-        Center
-        Normal
-        ScaleProportional
         Stretch
     End Enum
 
@@ -123,8 +115,6 @@ Namespace Telerik.Reporting.Drawing
         Public Property Name As String
         Public Property Size As Unit
         Public Property Bold As Boolean
-        Public Property Italic As Boolean
-        Public Property Underline As Boolean
     End Class
 
     Public Class Style

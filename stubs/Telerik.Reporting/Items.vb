@@ -16,8 +16,6 @@ Namespace Telerik.Reporting
 
     Public Enum DockingStyle
         None
-        Top
-        Bottom
         Left
         Right
         Fill
@@ -69,17 +67,6 @@ Namespace Telerik.Reporting
     Public Class ReportItemCollection
         Inherits Collection(Of ReportItemBase)
 
-        Private ReadOnly _owner As ReportItemBase
-
-        Public Sub New(owner As ReportItemBase)
-            _owner = owner
-        End Sub
-
-        Protected Overrides Sub InsertItem(index As Integer, child As ReportItemBase)
-            MyBase.InsertItem(index, child)
-            child.Parent = _owner
-        End Sub
-
         Public Sub AddRange(items As ReportItemBase())
             For Each child In items
                 Add(child)
@@ -99,7 +86,6 @@ Namespace Telerik.Reporting
 
     Public Class ReportItemBase
         Public Property Name As String
-        Public Property Parent As ReportItemBase
         Public Property Style As New Style
         Public Property StyleName As String
         Public Property Location As PointU
@@ -109,11 +95,7 @@ Namespace Telerik.Reporting
         Public Property KeepTogether As Boolean
         Public Property Bindings As New List(Of Binding)
         Public Property ConditionalFormatting As New List(Of FormattingRule)
-        Public ReadOnly Property Items As ReportItemCollection
-
-        Public Sub New()
-            Items = New ReportItemCollection(Me)
-        End Sub
+        Public ReadOnly Property Items As New ReportItemCollection
     End Class
 
     Public Class TextItemBase
