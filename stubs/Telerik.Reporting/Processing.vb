@@ -34,6 +34,11 @@ Namespace Telerik.Reporting.Processing
         Public Property RowNumber As Integer
         Public Property Rows As IList(Of Object)
         Public Property ReportType As Type
+
+        ''' <summary>The scope of row index of the same rows.</summary>
+        Public Function At(index As Integer) As Scope
+            Return New Scope With {.Row = If(index < Rows.Count, Rows(index), Nothing), .RowNumber = index + 1, .Rows = Rows, .ReportType = ReportType}
+        End Function
     End Class
 
     Friend Class ExpressionException
@@ -178,16 +183,12 @@ Namespace Telerik.Reporting.Processing
                 Case "format"
                     Return Function(s) String.Format(CultureInfo.CurrentCulture, ToText(args(0)(s)), args.Skip(1).Select(Function(a) a(s)).ToArray())
                 Case "sum"
-                    Return Function(s) s.Rows.Sum(Function(row) ToNumber(args(0)(RowScope(s, row))))
+                    Return Function(s) Enumerable.Range(0, s.Rows.Count).Sum(Function(i) ToNumber(args(0)(s.At(i))))
                 Case "count"
-                    Return Function(s) Enumerable.Count(s.Rows, Function(row) args(0)(RowScope(s, row)) IsNot Nothing)
+                    Return Function(s) Enumerable.Range(0, s.Rows.Count).Count(Function(i) args(0)(s.At(i)) IsNot Nothing)
                 Case Else
                     Return Function(s) CallFunction(s.ReportType, name, args.Select(Function(a) a(s)).ToArray())
             End Select
-        End Function
-
-        Private Shared Function RowScope(s As Scope, row As Object) As Scope
-            Return New Scope With {.Row = row, .RowNumber = s.Rows.IndexOf(row) + 1, .Rows = s.Rows, .ReportType = s.ReportType}
         End Function
 
         Private Shared Function ReadField(row As Object, field As String) As Object
@@ -263,7 +264,7 @@ Namespace Telerik.Reporting.Processing
         End Function
 
         Private Function ScopeOf(rows As IList(Of Object), index As Integer) As Scope
-            Return New Scope With {.Row = If(index < rows.Count, rows(index), Nothing), .RowNumber = index + 1, .Rows = rows, .ReportType = _report.GetType()}
+            Return New Scope With {.Rows = rows, .ReportType = _report.GetType()}.At(index)
         End Function
 
         Private Sub RenderSections(Of T As SectionBase)(scope As Scope)
@@ -285,7 +286,7 @@ Namespace Telerik.Reporting.Processing
             Dim keys As New List(Of String)
             For i = 0 To rows.Count - 1
                 Dim rowScope = ScopeOf(rows, i)
-                Dim key = String.Join(ChrW(0), group.Groupings.Where(Function(g) g.Expression IsNot Nothing).Select(Function(g) ExpressionParser.ToText(Evaluate(g.Expression.TrimStart("="c), rowScope))))
+                Dim key = String.Join(ChrW(0), group.Groupings.Where(Function(g) g.Expression IsNot Nothing).Select(Function(g) ExpressionParser.ToText(Evaluate(g.Expression, rowScope))))
                 Dim index = keys.IndexOf(key)
                 If index < 0 Then
                     keys.Add(key)
@@ -301,11 +302,13 @@ Namespace Telerik.Reporting.Processing
             Next
         End Sub
 
+        ''' <summary>The value of an expression, written with or without its leading "=".</summary>
         Private Function Evaluate(expression As String, scope As Scope) As Object
             Dim parsed As Func(Of Scope, Object) = Nothing
             If Not _parsed.TryGetValue(expression, parsed) Then
+                Dim text = expression.TrimStart()
                 Try
-                    parsed = ExpressionParser.Parse(expression)
+                    parsed = ExpressionParser.Parse(If(text.StartsWith("="), text.Substring(1), text))
                 Catch ex As ExpressionException
                     Dim message = ex.Message
                     parsed = Function(s)
@@ -424,7 +427,7 @@ Namespace Telerik.Reporting.Processing
             Dim value = If(item.Value, "")
             Dim result As Object
             If value.StartsWith("=") Then
-                result = Evaluate(value.Substring(1), scope)
+                result = Evaluate(value, scope)
             Else
                 result = System.Text.RegularExpressions.Regex.Replace(value, "\{([^{}]*)\}", Function(m) ExpressionParser.ToText(Evaluate(m.Groups(1).Value, scope)))
             End If
@@ -437,7 +440,7 @@ Namespace Telerik.Reporting.Processing
         Private Function BoundValue(item As ReportItemBase, propertyPath As String, value As Object, scope As Scope) As Object
             For Each binding In item.Bindings
                 If String.Equals(binding.PropertyPath, propertyPath, StringComparison.OrdinalIgnoreCase) Then
-                    value = Evaluate(binding.Expression.TrimStart().TrimStart("="c), scope)
+                    value = Evaluate(binding.Expression, scope)
                 End If
             Next
             Return value
@@ -445,9 +448,9 @@ Namespace Telerik.Reporting.Processing
 
         ''' <summary>Whether a filter holds: as numbers when both sides are numbers, else as texts.</summary>
         Private Function Holds(filter As Filter, scope As Scope) As Boolean
-            Dim left = Evaluate(filter.Expression.TrimStart().TrimStart("="c), scope)
+            Dim left = Evaluate(filter.Expression, scope)
             Dim right As Object = filter.Value
-            If filter.Value IsNot Nothing AndAlso filter.Value.TrimStart().StartsWith("=") Then right = Evaluate(filter.Value.TrimStart().Substring(1), scope)
+            If filter.Value IsNot Nothing AndAlso filter.Value.TrimStart().StartsWith("=") Then right = Evaluate(filter.Value, scope)
             Dim leftNumber, rightNumber As Double
             Dim comparison As Integer
             If Double.TryParse(ExpressionParser.ToText(left), NumberStyles.Float, CultureInfo.CurrentCulture, leftNumber) AndAlso
