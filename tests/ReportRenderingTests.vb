@@ -96,8 +96,8 @@ Public Class ReportRenderingTests
             "Escola Sede", New Bitmap(2, 2)))
 
         Assert.Contains("Escola Sede", text)
-        Assert.Contains("Ana | 0 | Processo | DATA | Total de 2 Dias Marcados", Lines(text))
-        Assert.Contains("Rui | 0 | Processo | DATA | Total de 1 Dias Marcados", Lines(text))
+        Assert.Contains("Ana | Processo | 0 | DATA | Total de 2 Dias Marcados", Lines(text))
+        Assert.Contains("Rui | Processo | 0 | DATA | Total de 1 Dias Marcados", Lines(text))
         Assert.True(text.IndexOf("02-08-2024") < text.IndexOf("Rui"))
     End Sub
 
@@ -141,10 +141,15 @@ Public Class ReportRenderingTests
             row("Julho", "Eva", New Dictionary(Of String, Integer))}, "Escola Sede", New Bitmap(2, 2)))
 
         Dim printed = Lines(text).ToList()
-        Dim ana = printed.Single(Function(l) l.Contains("| Ana |"))
-        Assert.Equal(2, ana.Split({"[Navy]"}, StringSplitOptions.None).Length - 1)
-        Assert.DoesNotContain("[Navy]", printed.Single(Function(l) l.Contains("| Eva |")))
-        Assert.True(printed.FindIndex(Function(l) l.Contains("| Eva |")) < printed.FindIndex(Function(l) l.Contains("| Rui |")))
+        ' Each painted cell stands in the column of its day: the header's cells from NOME on, a row's from the name on.
+        Dim header = printed.Single(Function(l) l.Contains("| NOME |")).Split({" | "}, StringSplitOptions.None).SkipWhile(Function(c) c <> "NOME").ToList()
+        Dim ana = printed.Single(Function(l) l.StartsWith("Ana |")).Split({" | "}, StringSplitOptions.None)
+        Assert.Equal({"NOME", "1", "2", "3", "4"}, header.Take(5))
+        Assert.Equal("TOTAL", header.Last())
+        Assert.Equal({header.IndexOf("3"), header.IndexOf("4")}, Enumerable.Range(0, ana.Length).Where(Function(i) ana(i).Contains("[Navy]")))
+        Assert.Equal("2", ana.Last())
+        Assert.DoesNotContain("[Navy]", printed.Single(Function(l) l.StartsWith("Eva |")))
+        Assert.True(printed.FindIndex(Function(l) l.StartsWith("Eva |")) < printed.FindIndex(Function(l) l.StartsWith("Rui |")))
         Assert.Equal({" | TOTAL DE FUNCIONÁRIOS NO MÊS | 2", " | TOTAL DE FUNCIONÁRIOS NO MÊS | 1"}, printed.Where(Function(l) l.Contains("NO MÊS")))
     End Sub
 

@@ -337,11 +337,11 @@ Namespace Telerik.Reporting.Processing
             If texts.Count > 0 Then _lines.Add(String.Join(" | ", texts))
         End Sub
 
-        ''' <summary>The items of a container and of its panels, by location: top, then left.</summary>
+        ''' <summary>The items of a container and of its panels, by location: top to the millimetre, then left.</summary>
         Private Shared Function Ordered(container As ReportItemBase) As IEnumerable(Of ReportItemBase)
             Dim placed As New List(Of Tuple(Of Double, Double, ReportItemBase))
             Collect(container, 0, 0, placed)
-            Return placed.OrderBy(Function(p) p.Item1).ThenBy(Function(p) p.Item2).Select(Function(p) p.Item3)
+            Return placed.OrderBy(Function(p) Math.Round(p.Item1, 1)).ThenBy(Function(p) p.Item2).Select(Function(p) p.Item3)
         End Function
 
         Private Shared Sub Collect(container As ReportItemBase, top As Double, left As Double, placed As List(Of Tuple(Of Double, Double, ReportItemBase)))
